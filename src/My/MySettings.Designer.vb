@@ -51,3 +51,15 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+    
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.OrderEntryAndInvoice.My.MySettings
+            Get
+                Return Global.OrderEntryAndInvoice.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -293,7 +293,7 @@ Partial Class CustomerInformation
         '
         'StateTextBox
         '
-        Me.StateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_InfoBindingSource, "State", True))
+        Me.StateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_InfoBindingSource, "State", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.StateTextBox.Enabled = False
         Me.StateTextBox.Location = New System.Drawing.Point(443, 10)
         Me.StateTextBox.Name = "StateTextBox"
@@ -303,7 +303,7 @@ Partial Class CustomerInformation
         '
         'CustomerNumberTextBox
         '
-        Me.CustomerNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_InfoBindingSource, "CustomerNumber", True))
+        Me.CustomerNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_InfoBindingSource, "CustomerNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CustomerNumberTextBox.Enabled = False
         Me.CustomerNumberTextBox.Location = New System.Drawing.Point(191, -9)
         Me.CustomerNumberTextBox.Name = "CustomerNumberTextBox"
@@ -354,6 +354,7 @@ Partial Class CustomerInformation
         '
         'CustNumLabel
         '
+        Me.CustNumLabel.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_InfoBindingSource, "CustomerNumber", True))
         Me.CustNumLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CustNumLabel.Location = New System.Drawing.Point(191, 14)
         Me.CustNumLabel.Name = "CustNumLabel"

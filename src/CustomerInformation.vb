@@ -63,10 +63,13 @@ Public Class CustomerInformation
         CustomerNumberTextBox.Text = CustNumLabel.Text
         'send the endedit command
         Customer_InfoBindingSource.EndEdit()
+        CType(Customer_InfoBindingSource.List, ComponentModel.ICancelAddNew).EndNew(Customer_InfoBindingSource.Position)
         'save to the database
         database.SubmitChanges()
 
-        'Refresh the datagridvew in the Order and Invoice table
+        'Refresh the datagridvew in the Order and Invoice table. Under Mono a replaced list keeps
+        'the old position, which must not lie past the end of a shorter list.
+        OrderEnteryAndInvoiceForm.Customer_InfoBindingSource.MoveFirst()
         OrderEnteryAndInvoiceForm.Customer_InfoBindingSource.DataSource = (From entry In database.Customer_Infos _
                                                           Order By entry.CustomerNumber _
                                                           Select entry)
@@ -107,6 +110,7 @@ Public Class CustomerInformation
 
         'Runs the add new entry command in the table
         Customer_InfoBindingSource.AddNew()
+        Customer_InfoBindingSource.MoveLast()
         'sets the next customer number to be value, so it will start iterating with the table properly
         CustNumLabel.Text = CStr(value)
         ' This is set after AddNew so it lands on the new row; CustNumLabel keeps the number
@@ -120,17 +124,17 @@ Public Class CustomerInformation
     End Sub
 
     'Updates what the next button does in the customer information
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         Customer_InfoBindingSource.MoveNext()
     End Sub
 
     'Updates what the prevous button does in the customer information
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousButton.Click
         Customer_InfoBindingSource.MovePrevious()
     End Sub
 
     'Updates what the delete button does in the customer info
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearButton.Click
         Customer_InfoBindingSource.RemoveCurrent()
     End Sub
 

@@ -274,7 +274,7 @@ Partial Class OrderEnteryAndInvoiceForm
         '
         'LargeTextBox
         '
-        Me.LargeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "Large", True))
+        Me.LargeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "Large", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LargeTextBox.Location = New System.Drawing.Point(391, 153)
         Me.LargeTextBox.Name = "LargeTextBox"
         Me.LargeTextBox.Size = New System.Drawing.Size(31, 20)
@@ -282,7 +282,7 @@ Partial Class OrderEnteryAndInvoiceForm
         '
         'MediumTextBox
         '
-        Me.MediumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "Medium", True))
+        Me.MediumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "Medium", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MediumTextBox.Location = New System.Drawing.Point(391, 179)
         Me.MediumTextBox.Name = "MediumTextBox"
         Me.MediumTextBox.Size = New System.Drawing.Size(31, 20)
@@ -290,7 +290,7 @@ Partial Class OrderEnteryAndInvoiceForm
         '
         'SmallTextBox
         '
-        Me.SmallTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "Small", True))
+        Me.SmallTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "Small", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SmallTextBox.Location = New System.Drawing.Point(391, 211)
         Me.SmallTextBox.Name = "SmallTextBox"
         Me.SmallTextBox.Size = New System.Drawing.Size(31, 20)
@@ -535,7 +535,7 @@ Partial Class OrderEnteryAndInvoiceForm
         '
         'OrderNumberTextBox
         '
-        Me.OrderNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "OrderNumber", True))
+        Me.OrderNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "OrderNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OrderNumberTextBox.Location = New System.Drawing.Point(344, 23)
         Me.OrderNumberTextBox.Name = "OrderNumberTextBox"
         Me.OrderNumberTextBox.Size = New System.Drawing.Size(44, 20)
@@ -543,7 +543,7 @@ Partial Class OrderEnteryAndInvoiceForm
         '
         'CustomerNumberTextBox1
         '
-        Me.CustomerNumberTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "CustomerNumber", True))
+        Me.CustomerNumberTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderAndProductBindingSource, "CustomerNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CustomerNumberTextBox1.Enabled = False
         Me.CustomerNumberTextBox1.Location = New System.Drawing.Point(22, 26)
         Me.CustomerNumberTextBox1.Name = "CustomerNumberTextBox1"

@@ -45,9 +45,10 @@ Public Class OrderEnteryAndInvoiceForm
 
         'orderNumberDisplay will control the increasing number of the ordernumber.
         orderNumberDisplay = Val(OrderNumberTextBox.Text) + 1
-        ' The next number must be read before AddNew. AddNew moves the current position to a new
-        ' blank row, and that row's number box would then be empty.
+        ' The next number must be read before AddNew. The current position then moves to the new
+        ' blank row, whose number box is empty.
         OrderAndProductBindingSource.AddNew()
+        OrderAndProductBindingSource.MoveLast()
 
         OrderLabel.Text = orderNumberDisplay
         ' Setting this box also fires OrderNumberTextBox_TextChanged, which copies the same value
@@ -131,10 +132,14 @@ Public Class OrderEnteryAndInvoiceForm
 
         'Connects the customer number to the order in the Bindingsource database
         CustomerNumberTextBox1.Text = CustomerNumberTextBox.Text
-        ' The customer number must be copied before Validate and EndEdit. Those calls push the
-        ' bound boxes' text into the current row, and SubmitChanges then writes that row.
+        LargeTextBox.Text = Product1QuantityTextBox.Text
+        MediumTextBox.Text = Product2QuantityTextBox.Text
+        SmallTextBox.Text = Product3QuantityTextBox.Text
+        ' These bound boxes write into the current row as they change, and SubmitChanges then
+        ' writes that row; EndNew hands a new row to its table.
         Me.Validate()
         OrderAndProductBindingSource.EndEdit()
+        CType(OrderAndProductBindingSource.List, ComponentModel.ICancelAddNew).EndNew(OrderAndProductBindingSource.Position)
         databaseOrder.SubmitChanges()
 
         'Initiates DisplayNewOrder subprogram, so that we can ensure that the previous

@@ -1,6 +1,4 @@
 Imports System.Reflection
-Imports OrderEntryAndInvoice
-Imports Program = OrderEntryAndInvoice.My
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -37,6 +35,19 @@ Public MustInherit Class FormsTest
         Program.Forms.OrderEnteryAndInvoiceForm.Show()
         Return Program.Forms.OrderEnteryAndInvoiceForm
     End Function
+
+    ''' <summary>Customer Information as Select Customer opens it.</summary>
+    Protected Shared Function OpenCustomerInformation() As CustomerInformation
+        StartProgram().CustomerNewButton.PerformClick()
+        Return Program.Forms.CustomerInformation
+    End Function
+
+    ''' <summary>Types into a box and leaves it, as a user does.</summary>
+    Protected Shared Sub Type(box As TextBox, text As String)
+        box.Select()
+        box.Text = text
+        box.Parent.SelectNextControl(box, True, True, True, True)
+    End Sub
 
     Protected Shared Sub AddCustomer(number As String, state As String)
         Using customers As New customerclassDataContext

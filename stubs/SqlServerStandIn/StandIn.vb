@@ -131,6 +131,7 @@ Public Module StandIn
     Private Function ReadMessage(stream As Stream, ByRef type As Byte, ByRef status As Byte) As Byte()
         Dim message As New MemoryStream
         Dim header(7) As Byte
+        status = 0
         Do
             If Not ReadFully(stream, header) Then Return Nothing
             type = header(0)

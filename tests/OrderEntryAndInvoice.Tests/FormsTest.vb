@@ -9,17 +9,14 @@ Imports System.Reflection
 Public MustInherit Class FormsTest
     Implements IDisposable
 
-    Private Shared ReadOnly DataFile As String = StartStandIn()
-
-    Private Shared Function StartStandIn() As String
+    Shared Sub New()
         ' As the program's application framework does before its first form.
         Application.EnableVisualStyles()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "OrderEntryAndInvoice.Tests.sqlite")
         IO.File.Delete(file)
         SqlServerStandIn.StandIn.Start(14330, file, IO.Path.Combine(IO.Path.GetDirectoryName(GetType(FormsTest).Assembly.Location), "OrderAndProducts.sql"))
         Program.Settings("OrderAndProductsConnectionString") = "Data Source=127.0.0.1,14330;User ID=tests;Password=tests"
-        Return file
-    End Function
+    End Sub
 
     Protected Sub New()
         Using customers As New customerclassDataContext, orders As New OrderClassDataContext

@@ -69,7 +69,7 @@ Public Module StandIn
                 ' The client resets a connection that comes back from its pool: whatever it left
                 ' open is rolled back.
                 If (status And &H8) <> 0 AndAlso transaction <> 0 Then
-                    Execute(db, "ROLLBACK", New Dictionary(Of String, String), New BinaryWriter(New MemoryStream))
+                    Run(db, "ROLLBACK")
                     transaction = 0
                 End If
                 Select Case type
@@ -105,14 +105,13 @@ Public Module StandIn
                         reply.Write(CByte(&HE3))
                         reply.Write(CUShort(11))
                         If operation = 5 Then
-                            Execute(db, "BEGIN", New Dictionary(Of String, String), New BinaryWriter(New MemoryStream))
+                            Run(db, "BEGIN")
                             transaction = BitConverter.ToInt64(descriptor, 0)
                             reply.Write(New Byte() {8, 8})
                             reply.Write(descriptor)
                             reply.Write(CByte(0))
                         Else
-                            Execute(db, If(operation = 7, "COMMIT", "ROLLBACK"), New Dictionary(Of String, String),
-                                    New BinaryWriter(New MemoryStream))
+                            Run(db, If(operation = 7, "COMMIT", "ROLLBACK"))
                             transaction = 0
                             reply.Write(New Byte() {If(operation = 7, CByte(9), CByte(10)), 0, 8})
                             reply.Write(descriptor)
@@ -193,6 +192,11 @@ Public Module StandIn
         End While
         Return statement
     End Function
+
+    ''' <summary>Runs a statement of the stand-in's own, whose result the client is not sent.</summary>
+    Private Sub Run(db As DbConnection, statement As String)
+        Execute(db, statement, New Dictionary(Of String, String), New BinaryWriter(New MemoryStream))
+    End Sub
 
     ''' <summary>Runs one request on SQLite and writes its result sets, its row count, or the
     ''' error with SQL Server's number for it.</summary>

@@ -9,10 +9,9 @@ Public Class CustomerInformation
     Dim database As New customerclassDataContext
     'Method to fill the table with all values
     Private Sub FillAll()
-        ' The numbers are compared as text, so MoveLast reaches the highest number only while all
-        ' numbers have the same count of digits.
+        ' The numbers are text, so shorter ones sort first and MoveLast reaches the highest number.
         Customer_InfoBindingSource.DataSource = (From entry In database.Customer_Infos _
-                                                Order By entry.CustomerNumber _
+                                                Order By entry.CustomerNumber.Length, entry.CustomerNumber _
                                                 Select entry)
 
 
@@ -36,12 +35,12 @@ Public Class CustomerInformation
                           "AL", "AR", "AZ", "CA", "CO", "CT", _
                           "DC", "DE", "FL", "GA", "HI", _
                           "IA", "ID", "IL", "IN", "KS", _
-                          "KT", "LA", "MA", "MD", "ME", _
+                          "KY", "LA", "MA", "MD", "ME", _
                           "MI", "MN", "MO", "MS", "MT", _
                           "NC", "ND", "NE", "NH", "NJ", _
                           "NM", "NV", "NY", "OH", "OK", _
                           "OR", "PA", "RI", "SC", "SD", _
-                          "TN", "TX", "UT", "VA", "WA", _
+                          "TN", "TX", "UT", "VA", "VT", "WA", _
                           "WI", "WV", "WY"}
 
         'Clear the state dropdown and then add all states ot the dropdown
@@ -71,7 +70,7 @@ Public Class CustomerInformation
         'the old position, which must not lie past the end of a shorter list.
         OrderEnteryAndInvoiceForm.Customer_InfoBindingSource.MoveFirst()
         OrderEnteryAndInvoiceForm.Customer_InfoBindingSource.DataSource = (From entry In database.Customer_Infos _
-                                                          Order By entry.CustomerNumber _
+                                                          Order By entry.CustomerNumber.Length, entry.CustomerNumber _
                                                           Select entry)
         'Set focus to the newest record
         OrderEnteryAndInvoiceForm.Customer_InfoBindingSource.MoveLast()
@@ -89,7 +88,7 @@ Public Class CustomerInformation
 
     'Event to change what is in the state text when the state combo box is changed
     Private Sub StateComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StateComboBox.SelectedIndexChanged
-        StateTextBox.Text = StateComboBox.SelectedItem.ToString
+        If StateComboBox.SelectedIndex <> -1 Then StateTextBox.Text = StateComboBox.SelectedItem.ToString
     End Sub
 
     'What happens when the add new item button is clicked
@@ -97,7 +96,7 @@ Public Class CustomerInformation
 
         'ensures that the customer information table is filled with all values
         Customer_InfoBindingSource.DataSource = (From entry In database.Customer_Infos _
-                                                 Order By entry.CustomerNumber _
+                                                 Order By entry.CustomerNumber.Length, entry.CustomerNumber _
                                                  Select entry)
 
         'Then the table is set to the highest customer number

@@ -21,7 +21,7 @@ Public Class OrderEnteryAndInvoiceForm
 
         'relates binding code to database and displays to Customer_InfoBindingSource
         Customer_InfoBindingSource.DataSource = From entry In database.Customer_Infos _
-                                                Order By entry.CustomerNumber _
+                                                Order By entry.CustomerNumber.Length, entry.CustomerNumber _
                                                 Select entry
 
         ' The customer source is bound first so CustomerNumberTextBox fills and enables order
@@ -33,12 +33,12 @@ Public Class OrderEnteryAndInvoiceForm
     Private Sub DisplayNewOrder()
 
         OrderAndProductBindingSource.DataSource = From entry In databaseOrder.OrderAndProducts _
-                                                    Order By entry.OrderNumber _
+                                                    Order By entry.OrderNumber.Length, entry.OrderNumber _
                                                     Select entry
 
         ' MoveLast puts the bound OrderNumberTextBox on the highest order number, because the
-        ' query sorts by OrderNumber. With no orders, Val("") gives 0, so the first order becomes
-        ' 1.
+        ' query sorts by OrderNumber, shorter numbers first. With no orders, Val("") gives 0, so
+        ' the first order becomes 1.
         OrderAndProductBindingSource.MoveLast()
 
         Dim orderNumberDisplay As Integer
@@ -65,11 +65,11 @@ Public Class OrderEnteryAndInvoiceForm
         Dim shippingResults As Integer
 
         'makes sure that there is somehting inputed that will be calculated
-        If Product1CheckBox.Checked = False And Product1QuantityTextBox.Text <> "0" Then
+        If Product1CheckBox.Checked = False And Val(Product1QuantityTextBox.Text) <> 0 Then
 
-        ElseIf Product2CheckBox.Checked = False And Product2QuantityTextBox.Text <> "0" Then
+        ElseIf Product2CheckBox.Checked = False And Val(Product2QuantityTextBox.Text) <> 0 Then
 
-        ElseIf Product3CheckBox.Checked = False And Product3QuantityTextBox.Text <> "0" Then
+        ElseIf Product3CheckBox.Checked = False And Val(Product3QuantityTextBox.Text) <> 0 Then
 
         Else
             'initializes the subtotalResult which affects the rest of the code
@@ -162,7 +162,7 @@ Public Class OrderEnteryAndInvoiceForm
         Dim addNew As Boolean = True
 
         Customer_InfoBindingSource.DataSource = From entry In database.Customer_Infos _
-                                                Order By entry.CustomerNumber _
+                                                Order By entry.CustomerNumber.Length, entry.CustomerNumber _
                                                 Select entry
 
         Customer_InfoBindingSource.MoveLast()
@@ -200,6 +200,7 @@ Public Class OrderEnteryAndInvoiceForm
             Case Else
                 MessageBox.Show("Enter numbers only", "Invalid Input", _
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+                e.SuppressKeyPress = True
                 ' Val keeps only the leading digits, for example "12x" becomes 12.
                 Product1QuantityTextBox.Text = Val(Product1QuantityTextBox.Text)
         End Select
@@ -222,6 +223,7 @@ Public Class OrderEnteryAndInvoiceForm
             Case Else
                 MessageBox.Show("Enter numbers only", "Invalid Input", _
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+                e.SuppressKeyPress = True
                 Product2QuantityTextBox.Text = Val(Product2QuantityTextBox.Text)
         End Select
     End Sub
@@ -243,6 +245,7 @@ Public Class OrderEnteryAndInvoiceForm
             Case Else
                 MessageBox.Show("Enter numbers only", "Invalid Input", _
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+                e.SuppressKeyPress = True
                 Product3QuantityTextBox.Text = Val(Product3QuantityTextBox.Text)
         End Select
     End Sub

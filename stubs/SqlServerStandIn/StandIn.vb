@@ -1,7 +1,8 @@
 ' Stand-in for SQL Server, used where none can be had. It listens on 127.0.0.1, speaks the part
 ' of TDS that the program's SqlClient sends (prelogin without encryption, any login, SQL batches,
 ' sp_executesql with string parameters, begin / commit / rollback) and hands every statement on,
-' unchanged, to SQLite (Mono.Data.Sqlite), with the data file attached as the schema dbo.
+' unchanged but for LEN, to SQLite (Mono.Data.Sqlite), with the data file attached as the schema
+' dbo.
 ' Usage: mono SqlServerStandIn.exe PORT DATAFILE SCHEMAFILE (the schema runs on a new data file).
 Imports System.Data.Common
 Imports System.IO
@@ -204,7 +205,8 @@ Public Module StandIn
         Dim start = reply.BaseStream.Position
         Try
             Using command = db.CreateCommand()
-                command.CommandText = statement
+                ' SQL Server's LEN is SQLite's LENGTH.
+                command.CommandText = statement.Replace("LEN(", "LENGTH(")
                 For Each value In values
                     Dim parameter = command.CreateParameter()
                     parameter.ParameterName = value.Key

@@ -13,19 +13,22 @@ Public Class CustomerWindowTests
         Assert.True(customer.Visible)
         Assert.Equal(2, customer.Customer_InfoBindingSource.Count)
         Assert.Equal("1", customer.CustomerNumberTextBox.Text)
-        Assert.Equal(50, customer.StateComboBox.Items.Count)
+        Assert.Equal(51, customer.StateComboBox.Items.Count)
         Assert.Equal("CA", customer.StateComboBox.Text)
+        Assert.Contains("KY", customer.StateComboBox.Items.Cast(Of String))
+        Assert.Contains("VT", customer.StateComboBox.Items.Cast(Of String))
     End Sub
 
     <Fact>
     Public Sub AddNewShowsABlankCustomerWithTheNextNumber()
-        AddCustomer("1", "CA")
+        AddCustomer("9", "CA")
+        AddCustomer("10", "TX")
         Dim customer = OpenCustomerInformation()
 
         customer.BindingNavigatorAddNewItem.PerformClick()
 
-        Assert.Equal("2", customer.CustNumLabel.Text)
-        Assert.Equal("2", customer.CustomerNumberTextBox.Text)
+        Assert.Equal("11", customer.CustNumLabel.Text)
+        Assert.Equal("11", customer.CustomerNumberTextBox.Text)
         Assert.Equal("", customer.FirstNameTextBox.Text)
         Assert.False(customer.CustNumComboBox.Enabled)
     End Sub
@@ -88,10 +91,14 @@ Public Class CustomerWindowTests
     Public Sub NextAndPreviousMoveThroughTheCustomers()
         AddCustomer("1", "CA")
         AddCustomer("2", "TX")
+        AddCustomer("3", "KT")
         Dim customer = OpenCustomerInformation()
 
         customer.NextButton.PerformClick()
         Assert.Equal({"2", "2", "TX"}, {customer.CustomerNumberTextBox.Text, customer.CustNumLabel.Text, customer.StateComboBox.Text})
+        customer.NextButton.PerformClick()
+        Assert.Equal({"3", "KT", ""}, {customer.CustNumLabel.Text, customer.StateTextBox.Text, customer.StateComboBox.Text})
+        customer.PreviousButton.PerformClick()
         customer.PreviousButton.PerformClick()
         Assert.Equal({"1", "1", "CA"}, {customer.CustomerNumberTextBox.Text, customer.CustNumLabel.Text, customer.StateComboBox.Text})
     End Sub
@@ -99,13 +106,14 @@ Public Class CustomerWindowTests
     <Fact>
     Public Sub ClearThenSaveDeletesTheShownCustomer()
         AddCustomer("1", "CA")
-        AddCustomer("2", "TX")
+        AddCustomer("9", "TX")
+        AddCustomer("10", "TX")
         Dim customer = OpenCustomerInformation()
 
         customer.clearButton.PerformClick()
         customer.saveButton.PerformClick()
 
-        Assert.Equal({"2"}, SavedCustomers().Select(Function(c) c.CustomerNumber))
-        Assert.Equal("2", Program.Forms.OrderEnteryAndInvoiceForm.CustomerNumberTextBox.Text)
+        Assert.Equal({"9", "10"}, SavedCustomers().Select(Function(c) c.CustomerNumber))
+        Assert.Equal("10", Program.Forms.OrderEnteryAndInvoiceForm.CustomerNumberTextBox.Text)
     End Sub
 End Class

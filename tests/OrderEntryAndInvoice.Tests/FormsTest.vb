@@ -55,7 +55,7 @@ Public MustInherit Class FormsTest
     End Sub
 
     Protected Shared Function SavedCustomers() As List(Of Customer_Info)
-        Return New customerclassDataContext().Customer_Infos.OrderBy(Function(c) c.CustomerNumber).ToList()
+        Return New customerclassDataContext().Customer_Infos.ToList().OrderBy(Function(c) CInt(c.CustomerNumber)).ToList()
     End Function
 
     Protected Shared Function SavedOrders() As List(Of OrderAndProduct)

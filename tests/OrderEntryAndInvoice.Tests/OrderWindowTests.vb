@@ -8,15 +8,16 @@ Public Class OrderWindowTests
         AddCustomer("2", "TX")
         AddCustomer("1", "CA")
         Dim main = StartProgram()
-        main.Product1QuantityTextBox.Text = "1"
-        main.SubmitButton.PerformClick()
+        For order = 1 To 10
+            main.SubmitButton.PerformClick()
+        Next
         main.Close()
 
         main = StartProgram()
 
         Assert.Equal("1", main.CustomerNumberTextBox.Text)
         Assert.Equal(2, main.Customer_InfoBindingSource.Count)
-        Assert.Equal("2", main.OrderLabel.Text)
+        Assert.Equal("11", main.OrderLabel.Text)
         Assert.True(main.OrderInfoGroupBox.Enabled)
     End Sub
 
@@ -91,6 +92,7 @@ Public Class OrderWindowTests
         main.Product1QuantityTextBox.Text = "2"
         main.SubmitButton.PerformClick()
         main.Product3QuantityTextBox.Text = "3"
+        Assert.Equal("$25.80", main.totalResultLabel.Text)
         main.SubmitButton.PerformClick()
 
         Assert.Equal({"1 2 0 0 1", "2 0 0 3 1"},
@@ -132,13 +134,13 @@ Public Class OrderWindowTests
 
     <Fact>
     Public Sub SelectCustomerWorksOutTheNextCustomerNumberAndOpensCustomerInformation()
-        AddCustomer("1", "CA")
-        AddCustomer("2", "TX")
+        AddCustomer("9", "CA")
+        AddCustomer("10", "TX")
         Dim main = StartProgram()
 
         main.CustomerNewButton.PerformClick()
 
-        Assert.Equal("3", main.TextBox1.Text)
+        Assert.Equal("11", main.TextBox1.Text)
         Assert.True(Program.Forms.CustomerInformation.Visible)
     End Sub
 End Class

@@ -92,7 +92,7 @@ Public Class CustomerInformation
     End Sub
 
     'What happens when the add new item button is clicked
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
 
         'ensures that the customer information table is filled with all values
         Customer_InfoBindingSource.DataSource = (From entry In database.Customer_Infos _
@@ -119,21 +119,18 @@ Public Class CustomerInformation
         CustNumComboBox.Enabled = False
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    End Sub
-
     'Updates what the next button does in the customer information
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         Customer_InfoBindingSource.MoveNext()
     End Sub
 
     'Updates what the prevous button does in the customer information
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousButton.Click
+    Private Sub PreviousButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousButton.Click
         Customer_InfoBindingSource.MovePrevious()
     End Sub
 
     'Updates what the delete button does in the customer info
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearButton.Click
+    Private Sub clearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearButton.Click
         Customer_InfoBindingSource.RemoveCurrent()
     End Sub
 
